@@ -1,0 +1,12 @@
+' The rules that the jobs rest on.
+Public Class RuleTests
+
+    <Fact>
+    Sub GeneratedGridsAreValid()
+        For i = 1 To 20
+            GenerateGrid()
+            checksum()
+            AssertValidGrid(win)
+        Next
+    End Sub
+End Class
