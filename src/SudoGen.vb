@@ -587,10 +587,6 @@ Module SudoGen
         ElseIf gg9 = Sudoku(80).Value Then
             Form1.opt81.Text = Sudoku(80).Value
         End If
-
-        ' Locking runs only here, after block 9, which newgame fills last, so all revealed digits
-        ' are in place first.
-        Call lockgenerated()
     End Function
 
 
@@ -635,6 +631,8 @@ Module SudoGen
         Call generategame7()
         Call generategame8()
         Call generategame9()
+        ' Locking runs after block 9, which is filled last, so all revealed digits are in place.
+        Call lockgenerated()
         ' A full valid grid sums to 405, which is nine rows of 1+2+...+9 = 45. Any other total
         ' means the grid was not built, so the board is wiped.
         If Not txtsu = 405 Then Call cleargame()

@@ -9,4 +9,13 @@ Public Class RuleTests
             AssertValidGrid(win)
         Next
     End Sub
+
+    <Fact>
+    Sub EveryNewGameLocksItsGivens()
+        Dim f = NewForm()
+        For i = 1 To 20
+            newgame()
+            AssertGivensLocked(f)
+        Next
+    End Sub
 End Class
