@@ -18,4 +18,16 @@ Public Class RuleTests
             AssertGivensLocked(f)
         Next
     End Sub
+
+    <Fact>
+    Sub BoxOptNIsPositionNMinusOneOfWinAndOfTheSavedLines()
+        Dim f = NewForm()
+        gamesolv = win
+        readgame2()
+        For n = 1 To 81
+            Assert.Equal(win(n - 1).ToString(), Box(f, n).Text)
+        Next
+        savegame2()
+        Assert.Equal(win, savegenerat2)
+    End Sub
 End Class
