@@ -126,7 +126,7 @@ Module Module1
             End If
         Next
         ' Only the givens are on the board at this point, so only they become read-only and red.
-        For Each box As TextBox In Form1.Controls
+        For Each box As TextBox In Form1.Controls.OfType(Of TextBox)()
             If box.Text <> "" Then
                 box.ReadOnly = True
             Else
@@ -134,7 +134,7 @@ Module Module1
             End If
         Next
 
-        For Each box As TextBox In Form1.Controls
+        For Each box As TextBox In Form1.Controls.OfType(Of TextBox)()
             If box.Text <> "" Then
                 box.ForeColor = Color.Red
             Else

@@ -597,7 +597,7 @@ Module SudoGen
 
         ' At this point only revealed digits are filled, because cleargame emptied every box
         ' first. Those become read-only and red, and the rest stay editable and black.
-        For Each c As TextBox In Form1.Controls
+        For Each c As TextBox In Form1.Controls.OfType(Of TextBox)()
             If c.Text <> "" Then
                 c.ReadOnly = True
             Else
@@ -605,7 +605,7 @@ Module SudoGen
             End If
         Next
 
-        For Each c1 In Form1.Controls
+        For Each c1 In Form1.Controls.OfType(Of TextBox)()
             If c1.Text <> "" Then
                 c1.ForeColor = Color.Red
             Else
@@ -656,7 +656,7 @@ Module SudoGen
             End If
         Next
 
-        For Each c In Form1.Controls
+        For Each c In Form1.Controls.OfType(Of TextBox)()
             If TypeOf c Is TextBox Then
                 c.ReadOnly = False
             End If
