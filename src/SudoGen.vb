@@ -657,9 +657,7 @@ Module SudoGen
         Next
 
         For Each c In Form1.Controls.OfType(Of TextBox)()
-            If TypeOf c Is TextBox Then
-                c.ReadOnly = False
-            End If
+            c.ReadOnly = False
         Next
 
     End Function
