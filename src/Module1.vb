@@ -18,10 +18,8 @@ Module Module1
                 If t <> "" Then field = field + t Else If t = "" Then field = field + "."
             End If
         Next
-        Dim str1 As String = field
-
         Dim charList As New List(Of Char)
-        charList.AddRange(str1.ToCharArray)
+        charList.AddRange(field.ToCharArray)
         ' The board string is collected in Form1.Controls order and then reversed, so character
         ' i-1 lines up with box "opt" & i as read back by readgame1 and readgame2. Reordering the
         ' boxes on the form shifts every saved cell.
@@ -47,10 +45,8 @@ Module Module1
                 If t <> "" Then field = field + t Else If t = "" Then field = field + "."
             End If
         Next
-        Dim str1 As String = field
-
         Dim charList As New List(Of Char)
-        charList.AddRange(str1.ToCharArray)
+        charList.AddRange(field.ToCharArray)
         charList.Reverse()
 
         field = ""
@@ -109,18 +105,17 @@ Module Module1
     '------------------------------------
     Function readgame1() As Integer
         On Error Resume Next
-        Dim str4 As String = gamecond
         For i As Integer = 1 To 81
-            Dim foundControls() As Control = Form1.Controls.Find("opt" & String.Format("{0}", i), True)
+            Dim foundControls() As Control = Form1.Controls.Find("opt" & i, True)
 
             If foundControls.Length > 0 AndAlso TypeOf foundControls(0) Is TextBox Then
-                Dim txt6 As TextBox = CType(foundControls(0), TextBox)
+                Dim txt As TextBox = CType(foundControls(0), TextBox)
 
-                If str4.Substring(i - 1, 1) <> "." Then
-                    txt6.Text = str4.Substring(i - 1, 1)
+                If gamecond.Substring(i - 1, 1) <> "." Then
+                    txt.Text = gamecond.Substring(i - 1, 1)
                 Else
-                    If str4.Substring(i - 1, 1) = "." Then
-                        txt6.Text = ""
+                    If gamecond.Substring(i - 1, 1) = "." Then
+                        txt.Text = ""
                     End If
                 End If
             End If
@@ -147,18 +142,17 @@ Module Module1
 
     Function readgame2() As Integer
         On Error Resume Next
-        Dim str5 As String = gamesolv
         For i As Integer = 1 To 81
-            Dim foundControls() As Control = Form1.Controls.Find("opt" & String.Format("{0}", i), True)
+            Dim foundControls() As Control = Form1.Controls.Find("opt" & i, True)
 
             If foundControls.Length > 0 AndAlso TypeOf foundControls(0) Is TextBox Then
-                Dim txt7 As TextBox = CType(foundControls(0), TextBox)
+                Dim txt As TextBox = CType(foundControls(0), TextBox)
 
-                If str5.Substring(i - 1, 1) <> "." Then
-                    txt7.Text = str5.Substring(i - 1, 1)
+                If gamesolv.Substring(i - 1, 1) <> "." Then
+                    txt.Text = gamesolv.Substring(i - 1, 1)
                 Else
-                    If str5.Substring(i - 1, 1) = "." Then
-                        txt7.Text = ""
+                    If gamesolv.Substring(i - 1, 1) = "." Then
+                        txt.Text = ""
                     End If
                 End If
             End If
@@ -168,22 +162,20 @@ Module Module1
     '------------------------------------
     Function bonus() As Integer
         On Error Resume Next
-        Dim q As Control
-        Dim m2 As String
+        Dim c As Control
+        Dim t As String
 
         '---------------------
         Dim field As String = ""
 
-        For Each q In Form1.Controls
-            If TypeOf q Is TextBox Then
-                m2 = q.Text
-                If m2 <> "" Then field = field + m2 Else If m2 = "" Then field = field + "."
+        For Each c In Form1.Controls
+            If TypeOf c Is TextBox Then
+                t = c.Text
+                If t <> "" Then field = field + t Else If t = "" Then field = field + "."
             End If
         Next
-        Dim str1 As String = field
-
         Dim charList As New List(Of Char)
-        charList.AddRange(str1.ToCharArray)
+        charList.AddRange(field.ToCharArray)
         charList.Reverse()
 
         field = ""
@@ -192,29 +184,26 @@ Module Module1
         Next
         getzero = field
         '----------------------
-        Dim str7 As String = getzero
-        Dim str8 As String = win
-
-        Dim flag3 As Boolean = False
+        Dim zeroFound As Boolean = False
         For i As Integer = 1 To 81
             ' A hint is only given if at least one box holds "0".
-            If str7.Substring(i - 1, 1) = "0" Then
-                flag3 = True
+            If getzero.Substring(i - 1, 1) = "0" Then
+                zeroFound = True
                 Exit For
             Else
-                If str7.Substring(i - 1, 1) <> "0" Then
-                    flag3 = False
+                If getzero.Substring(i - 1, 1) <> "0" Then
+                    zeroFound = False
                 End If
             End If
         Next
-        If flag3 = True Then
+        If zeroFound = True Then
             For i As Integer = 1 To 81
-                Dim foundControls() As Control = Form1.Controls.Find("opt" & String.Format("{0}", i), True)
+                Dim foundControls() As Control = Form1.Controls.Find("opt" & i, True)
 
                 If foundControls.Length > 0 AndAlso TypeOf foundControls(0) Is TextBox Then
                     Dim txt As TextBox = CType(foundControls(0), TextBox)
 
-                    If str7.Substring(i - 1, 1) = "0" Then
+                    If getzero.Substring(i - 1, 1) = "0" Then
                         ' maxbonus is module-level and counts across calls. For example, three
                         ' zeros and then three more fill five boxes, and the sixth zero raises it
                         ' to 6, shows the limit message and stops.
@@ -222,7 +211,7 @@ Module Module1
                         If maxbonus <= 5 Then
                             ' Takes the digit at the same position of win, so win must be in the
                             ' same cell order as getzero.
-                            txt.Text = str8.Substring(i - 1, 1)
+                            txt.Text = win.Substring(i - 1, 1)
                         Else
                             If maxbonus > 5 Then
                                 MsgBox("Имате право на Жокер 5 пъти :-P", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "СУДОКУ")
@@ -233,7 +222,7 @@ Module Module1
                 End If
             Next
         Else
-            If flag3 = False Then
+            If zeroFound = False Then
                 MsgBox("Където желаете да се покаже 'Жокер', трябва да въведете в квадратчето '0' (нула)!" & vbNewLine _
                        + vbNewLine + "Имате право на Жокер 5 пъти.", _
                        MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "СУДОКУ")
