@@ -31,17 +31,16 @@ Module SudoGen
         Next
         Do
             If options(counter).Count <> 0 Then 'if the current Square has available options...
-                ' This local r hides the module Random r, but GetRan still uses the module one.
-                Dim r As Integer = GetRan(0, options(counter).Count - 1) 'pick an option at random
-                Dim op As Integer = options(counter)(r)
+                Dim pick As Integer = GetRan(0, options(counter).Count - 1) 'pick an option at random
+                Dim op As Integer = options(counter)(pick)
                 If Not Conflicts(square, Item(counter, op)) Then ' test it
                     square(counter) = Item(counter, op) 'if it passes, adjust the number and move onto the next Square
                     ' The accepted digit is removed too, so a later backtrack to this cell cannot
                     ' pick it again.
-                    Call options(counter).RemoveAt(r)
+                    Call options(counter).RemoveAt(pick)
                     counter += 1
                 Else
-                    options(counter).RemoveAt(r) 'if it conflicts, remove the option and try another
+                    options(counter).RemoveAt(pick) 'if it conflicts, remove the option and try another
                 End If
             Else
                 ' Refill before stepping back, so this cell gets all nine digits again once an
@@ -591,8 +590,6 @@ Module SudoGen
 
 
     Function lockgenerated() As Integer
-        Dim c1 As TextBox
-
         On Error Resume Next
 
         ' At this point only revealed digits are filled, because cleargame emptied every box
@@ -605,11 +602,11 @@ Module SudoGen
             End If
         Next
 
-        For Each c1 In Form1.Controls.OfType(Of TextBox)()
-            If c1.Text <> "" Then
-                c1.ForeColor = Color.Red
+        For Each c As TextBox In Form1.Controls.OfType(Of TextBox)()
+            If c.Text <> "" Then
+                c.ForeColor = Color.Red
             Else
-                c1.ForeColor = Color.Black
+                c.ForeColor = Color.Black
             End If
         Next
     End Function
@@ -663,7 +660,6 @@ Module SudoGen
     End Function
 
     Function checksolution() As Integer
-        Dim s As String
         Dim letters As List(Of Char)
 
         On Error Resume Next
@@ -685,9 +681,8 @@ Module SudoGen
             End If
         Next
 
-        s = txtuu
         letters = New List(Of Char)
-        letters.AddRange(s.ToCharArray())
+        letters.AddRange(txtuu.ToCharArray())
         ' Boxes are read in Form1.Controls order. Reversing assumes that order runs from the last
         ' cell to the first, so the result lines up with win, which starts at cell 0.
         letters.Reverse()
