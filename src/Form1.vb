@@ -10,9 +10,7 @@ Public Class Form1
         Select Case MsgBox("Желаете ли да излезете от играта ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "СУДОКУ")
             Case MsgBoxResult.Yes
                 e.Cancel = False
-                On Error Resume Next
-                Dim websitetogo = "http://www.puzzle-author.example/"
-                System.Diagnostics.Process.Start(websitetogo)
+                System.Diagnostics.Process.Start("http://www.puzzle-author.example/")
             Case MsgBoxResult.No
                 e.Cancel = True
         End Select
@@ -53,8 +51,7 @@ Public Class Form1
     Private Sub MnuAboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuAboutToolStripMenuItem.Click
         MsgBox("Автор на играта - author@puzzle-author.example" & vbCrLf & "www.puzzle-author.example", MsgBoxStyle.Information, "СУДОКУ")
         On Error Resume Next
-        Dim websitetogo = "http://www.puzzle-author.example/"
-        System.Diagnostics.Process.Start(websitetogo)
+        System.Diagnostics.Process.Start("http://www.puzzle-author.example/")
     End Sub
 
     Private Sub MnuExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuExitToolStripMenuItem.Click
@@ -138,8 +135,7 @@ Public Class Form1
     Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
         MsgBox("Автор на играта - author@puzzle-author.example" & vbCrLf & "www.puzzle-author.example", MsgBoxStyle.Information, "СУДОКУ")
         On Error Resume Next
-        Dim websitetogo = "http://www.puzzle-author.example/"
-        System.Diagnostics.Process.Start(websitetogo)
+        System.Diagnostics.Process.Start("http://www.puzzle-author.example/")
     End Sub
 
     Private Sub MnuGetBonusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuGetBonusToolStripMenuItem.Click
