@@ -27,12 +27,12 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        Dim BoardX As Integer
-        Dim BoardY As Integer
-        BoardX = MousePosition.X - Me.Location.X - 5
-        BoardY = MousePosition.Y - Me.Location.Y - 23
-        Dim pntAndPoint As New Point(BoardX, BoardY)
-        ContextMenuStrip1.Show(Me, pntAndPoint)
+        Dim menuX As Integer
+        Dim menuY As Integer
+        menuX = MousePosition.X - Me.Location.X - 5
+        menuY = MousePosition.Y - Me.Location.Y - 23
+        Dim menuPoint As New Point(menuX, menuY)
+        ContextMenuStrip1.Show(Me, menuPoint)
     End Sub
 
     Private Sub MnuNewGameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuNewGameToolStripMenuItem.Click
@@ -165,14 +165,14 @@ Public Class Form1
     ''' </summary>
     Private Sub btnNewGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewGame.Click
         On Error Resume Next
-        Dim BoardX As Integer
-        Dim BoardY As Integer
+        Dim menuX As Integer
+        Dim menuY As Integer
         ' The cursor's screen position is taken relative to the form's outer corner, less fixed
         ' pixel offsets, so the menu appears near the pointer.
-        BoardX = MousePosition.X - Me.Location.X - 5
-        BoardY = MousePosition.Y - Me.Location.Y - 23
-        Dim pntAndPoint As New Point(BoardX, BoardY)
-        ContextMenuStrip1.Show(Me, pntAndPoint)
+        menuX = MousePosition.X - Me.Location.X - 5
+        menuY = MousePosition.Y - Me.Location.Y - 23
+        Dim menuPoint As New Point(menuX, menuY)
+        ContextMenuStrip1.Show(Me, menuPoint)
     End Sub
 
     ''' <summary>
